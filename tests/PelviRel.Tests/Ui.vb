@@ -13,4 +13,10 @@ Module Ui
     Sub Raise(control As Control, method As String, e As EventArgs)
         GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {e})
     End Sub
+
+    ''' <summary>Clicks the middle of a column of the game's board.</summary>
+    Sub ClickColumn(game As FormMultiPlayerLocal, column As Integer)
+        Dim x = (2 * column + 1) * game.PictureBoxBoard.Width \ 14
+        Raise(game.PictureBoxBoard, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, x, 10, 0))
+    End Sub
 End Module

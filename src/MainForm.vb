@@ -220,7 +220,7 @@ Public Class MainForm
             ' prompts.
             MailMessage.Body = RichTextBoxMail.Text
 
-            Dim SmtpClient As New System.Net.Mail.SmtpClient("auth.smtp.1and1.fr", 587)
+            Dim SmtpClient As New System.Net.Mail.SmtpClient(My.Settings.SmtpHost, 587)
             SmtpClient.EnableSsl = True
             SmtpClient.Credentials = New System.Net.NetworkCredential("games@studio.example", "SMTP_PASSWORD_PLACEHOLDER")
             SmtpClient.Send(MailMessage)

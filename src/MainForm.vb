@@ -205,7 +205,7 @@ Public Class MainForm
     End Sub
     Private Sub ButtonSend_Click(sender As Object, e As EventArgs) Handles ButtonSend.Click
         ' The button is disabled before the thread starts so a second click cannot begin another
-        ' send. No shown code re-enables it, so only one message can be sent per run.
+        ' send. SendMail re-enables it only when the send fails, so one message is sent per run.
         ButtonSend.Enabled = False
         SendmailTHREAD = New System.Threading.Thread(AddressOf SendMail)
         SendmailTHREAD.Start()
@@ -218,16 +218,20 @@ Public Class MainForm
             MailMessage.Subject = "User Contact"
             ' The body is the box's full text, including the "Your Email :" and "Message :"
             ' prompts.
-            MailMessage.Body = RichTextBoxMail.Text
+            MailMessage.Body = Invoke(Function() RichTextBoxMail.Text)
 
             Dim SmtpClient As New System.Net.Mail.SmtpClient(My.Settings.SmtpHost, 587)
             SmtpClient.EnableSsl = True
-            SmtpClient.Credentials = New System.Net.NetworkCredential("games@studio.example", "SMTP_PASSWORD_PLACEHOLDER")
+            SmtpClient.Credentials = New System.Net.NetworkCredential("games@studio.example", My.Settings.SmtpPassword)
             SmtpClient.Send(MailMessage)
-            ' Only fr-FR and en-EN change the label. Spanish keeps "Enviar".
-            If Langue.Text = "fr-FR" Then ButtonSend.Text = "Envoyer!" Else If Langue.Text = "en-EN" Then ButtonSend.Text = "Sent!"
+            SmtpClient.Dispose()
+            MailMessage.Dispose()
+            ' Only fr-FR and en-EN change the label. Spanish keeps "Enviar". The controls are changed on
+            ' the menu's own thread, and not at all once the menu has closed during the send.
+            If IsHandleCreated Then Invoke(Sub() If Langue.Text = "fr-FR" Then ButtonSend.Text = "Envoyé!" Else If Langue.Text = "en-EN" Then ButtonSend.Text = "Sent!")
         Catch ex As Exception
             MsgBox("ERROR : Send failed!", MsgBoxStyle.Critical, "ERROR - MAIL")
+            If IsHandleCreated Then Invoke(Sub() ButtonSend.Enabled = True)
         End Try
     End Sub
     Private Sub PictureBoxPayPal_Click(sender As Object, e As EventArgs) Handles PictureBoxPayPal.Click
